@@ -1,0 +1,105 @@
+Public Class Form1
+    ''' <summary>
+    ''' Counts open tabs. Tabs are only appended at the end, so this is also the index the next new
+    ''' tab gets.
+    ''' </summary>
+    Dim i As Integer = 0
+
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        Dim fd As OpenFileDialog = New OpenFileDialog()
+        fd.InitialDirectory = "C:\"
+        fd.Filter = "PDF Files (*.PDF)| *.pdf"
+        If fd.ShowDialog() = DialogResult.OK Then
+            TabControl1.Visible = True
+            Dim wb As AxAcroPDFLib.AxAcroPDF
+            wb = New AxAcroPDFLib.AxAcroPDF()
+            TabControl1.TabPages.Add("1", "blank")
+            ' With two tabs open, i is 2 and the new tab sits at index 2, so this selects it
+            ' before the viewer is added.
+            TabControl1.SelectTab(i)
+            wb.Name = "wb"
+            wb.Dock = DockStyle.Fill
+            TabControl1.SelectedTab.Controls.Add(wb)
+            Dim strName As String = fd.FileName
+
+            Try
+                wb.LoadFile(strName)
+            Catch
+                MsgBox("The file is either not a valide pdf file, corrupt or in use", MsgBoxStyle.Critical, "Error reading file")
+            End Try
+            ' The tab is kept and titled even when loading fails, so i stays equal to the tab
+            ' count.
+            wb.Visible = True
+            TabControl1.TabPages(i).Text = System.IO.Path.GetFileNameWithoutExtension(strName) + ".pdf"
+            Me.Text = TabControl1.SelectedTab.Text + " - " + "What-The PDF viewer"
+            i = i + 1
+            CurrentPDFToolStripMenuItem.Enabled = True
+            AllPDFToolStripMenuItem.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "What-The PDF viewer"
+        TabControl1.Visible = False
+        TabControl1.Dock = DockStyle.Fill
+        CurrentPDFToolStripMenuItem.Enabled = False
+        AllPDFToolStripMenuItem.Enabled = False
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        ' A count of zero means no files are open, so the plain title is shown.
+        If i <= 0 Then
+            Me.Text = "What-The PDF viewer"
+        Else
+            Try
+                Me.Text = TabControl1.SelectedTab.Text + " - " + "What-The PDF viewer"
+            Catch
+                Me.Text = "What-The PDF viewer"
+            End Try
+        End If
+    End Sub
+
+    Private Sub CurrentPDFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrentPDFToolStripMenuItem.Click
+        If i > 0 Then
+            ' Disposing the page removes it from TabControl1 along with its viewer. i must drop by
+            ' one to keep matching the tab count.
+            TabControl1.SelectedTab.Dispose()
+            i = i - 1
+        End If
+        If i = 0 Then
+            TabControl1.Visible = False
+            AllPDFToolStripMenuItem.Enabled = False
+            CurrentPDFToolStripMenuItem.Enabled = False
+
+        End If
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Try
+            Me.Close()
+        Catch
+            MsgBox("Sorry but the application experienced an error while closing and could not close", MsgBoxStyle.Information, "Error Closing")
+        End Try
+    End Sub
+
+    Private Sub AllPDFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllPDFToolStripMenuItem.Click
+        If i > 0 Then
+            While Not i = 0
+                ' Each pass removes whichever tab became selected after the last removal, so i
+                ' passes close every tab.
+                TabControl1.SelectedTab.Dispose()
+                i = i - 1
+            End While
+            i = 0
+            TabControl1.Visible = False
+            AllPDFToolStripMenuItem.Enabled = False
+            CurrentPDFToolStripMenuItem.Enabled = False
+        End If
+    End Sub
+
+    Private Sub AboutWhatThePdfViewerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutWhatThePdfViewerToolStripMenuItem.Click
+        AboutBox1.Visible = True
+    End Sub
+
+
+End Class
