@@ -1,0 +1,99 @@
+Imports System.IO
+
+Public Class ViewerTests
+    Private Const Plain As String = "What-The PDF viewer"
+    Private Shared ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+
+    ''' <summary>Writes a file of the given content to the test folder and returns its path.</summary>
+    Private Shared Function WriteFile(ByVal name As String, ByVal content As String) As String
+        Dim p As String = Path.Combine(Folder, name)
+        File.WriteAllText(p, content)
+        Return p
+    End Function
+
+    ''' <summary>
+    ''' Clicks File > Open and answers what follows from a timer: the file dialog gets the path and
+    ''' its Open button is clicked; any other window (the message box) is closed and its caption kept.
+    ''' </summary>
+    Private Shared Function Open(ByVal f As Form1, ByVal fileName As String) As List(Of String)
+        Dim captions As New List(Of String)
+        Using t As New Timer() With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each o As Form In Application.OpenForms
+                                       If o Is f Then Continue For
+                                       Dim nameBox As ComboBox = o.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                                       If nameBox Is Nothing Then
+                                           captions.Add(o.Text)
+                                           o.Close()
+                                       Else
+                                           nameBox.Text = fileName
+                                           o.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                       End If
+                                       Exit For
+                                   Next
+                               End Sub
+            t.Start()
+            f.OpenToolStripMenuItem.PerformClick()
+        End Using
+        Return captions
+    End Function
+
+    Private Shared Function Shown() As Form1
+        Dim f As New Form1()
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Sub AssertNoFilesOpen(ByVal f As Form1)
+        Assert.Equal(0, f.TabControl1.TabCount)
+        Assert.False(f.TabControl1.Visible)
+        Assert.False(f.CurrentPDFToolStripMenuItem.Enabled)
+        Assert.False(f.AllPDFToolStripMenuItem.Enabled)
+        Assert.Equal(Plain, f.Text)
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheMainWindow()
+        Dim title As String = Nothing
+        Dim tabsVisible, closeCurrent, closeAll As Boolean
+        Dim background As System.Drawing.Image = Nothing
+        Dim check As EventHandler = Sub()
+                                        Dim f As Form1 = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
+                                        If f Is Nothing OrElse title IsNot Nothing Then Return
+                                        title = f.Text
+                                        tabsVisible = f.TabControl1.Visible
+                                        closeCurrent = f.CurrentPDFToolStripMenuItem.Enabled
+                                        closeAll = f.AllPDFToolStripMenuItem.Enabled
+                                        background = f.MenuStrip1.BackgroundImage
+                                        f.Close()
+                                    End Sub
+        AddHandler Application.Idle, check
+        Try
+            GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
+        Finally
+            RemoveHandler Application.Idle, check
+        End Try
+        Assert.Equal(Plain, title)
+        Assert.False(tabsVisible)
+        Assert.False(closeCurrent)
+        Assert.False(closeAll)
+        Assert.NotNull(background)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProductAndOpensAnewAfterOK()
+        Using f As Form1 = Shown()
+            f.AboutWhatThePdfViewerToolStripMenuItem.PerformClick()
+            Dim about As AboutBox1 = Application.OpenForms.OfType(Of AboutBox1)().Single()
+            Assert.True(about.Visible)
+            Assert.Equal(Plain, about.LabelProductName.Text)
+            about.OKButton.PerformClick()
+            Assert.True(about.IsDisposed)
+            f.AboutWhatThePdfViewerToolStripMenuItem.PerformClick()
+            Dim again As AboutBox1 = Application.OpenForms.OfType(Of AboutBox1)().Single()
+            Assert.NotSame(about, again)
+            Assert.True(again.Visible)
+            again.Close()
+        End Using
+    End Sub
+End Class
