@@ -96,4 +96,70 @@ Public Class ViewerTests
             again.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub OpenAddsATabForEachFileAndKeepsTheTabOfABadOne()
+        Using f As Form1 = Shown()
+            Assert.Empty(Open(f, WriteFile("first.pdf", "%PDF-1.4")))
+            Assert.Empty(Open(f, WriteFile("second.pdf", "%PDF-1.4")))
+            Assert.Equal(2, f.TabControl1.TabCount)
+            Assert.Equal(1, f.TabControl1.SelectedIndex)
+            Assert.Equal("second.pdf", f.TabControl1.SelectedTab.Text)
+            Assert.Equal("second.pdf - " + Plain, f.Text)
+            Assert.True(f.TabControl1.Visible)
+            Assert.True(f.CurrentPDFToolStripMenuItem.Enabled)
+            Assert.True(f.AllPDFToolStripMenuItem.Enabled)
+            Dim viewer As AxAcroPDFLib.AxAcroPDF = f.TabControl1.SelectedTab.Controls.OfType(Of AxAcroPDFLib.AxAcroPDF)().Single()
+            Assert.Equal(DockStyle.Fill, viewer.Dock)
+
+            Assert.Equal({"Error reading file"}, Open(f, WriteFile("notes.txt", "plain text")))
+            Assert.Equal(3, f.TabControl1.TabCount)
+            Assert.Equal("notes.pdf", f.TabControl1.TabPages(2).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheTitleFollowsTheSelectedTab()
+        Using f As Form1 = Shown()
+            Open(f, WriteFile("first.pdf", "%PDF-1.4"))
+            Open(f, WriteFile("second.pdf", "%PDF-1.4"))
+            f.TabControl1.SelectedIndex = 0
+            Assert.Equal("first.pdf - " + Plain, f.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CloseCurrentRemovesTheSelectedTabUntilNoneIsLeft()
+        Using f As Form1 = Shown()
+            Open(f, WriteFile("first.pdf", "%PDF-1.4"))
+            Open(f, WriteFile("second.pdf", "%PDF-1.4"))
+            f.TabControl1.SelectedIndex = 0
+            f.CurrentPDFToolStripMenuItem.PerformClick()
+            Assert.Equal("second.pdf", f.TabControl1.TabPages.Cast(Of TabPage)().Single().Text)
+            Assert.Equal("second.pdf - " + Plain, f.Text)
+            f.CurrentPDFToolStripMenuItem.PerformClick()
+            AssertNoFilesOpen(f)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CloseAllRemovesEveryTabAndOpenStartsAgainAtOne()
+        Using f As Form1 = Shown()
+            For Each name As String In {"first.pdf", "second.pdf", "third.pdf"}
+                Open(f, WriteFile(name, "%PDF-1.4"))
+            Next
+            f.AllPDFToolStripMenuItem.PerformClick()
+            AssertNoFilesOpen(f)
+            Open(f, WriteFile("first.pdf", "%PDF-1.4"))
+            Assert.Equal(1, f.TabControl1.TabCount)
+            Assert.Equal("first.pdf - " + Plain, f.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindow()
+        Dim f As Form1 = Shown()
+        f.ExitToolStripMenuItem.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
 End Class
