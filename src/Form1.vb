@@ -65,6 +65,8 @@ Public Class Form1
             ' one to keep matching the tab count.
             TabControl1.SelectedTab.Dispose()
             i = i - 1
+            ' The selected index may not change when a page goes, so the title is set here too.
+            TabControl1_SelectedIndexChanged(sender, e)
         End If
         If i = 0 Then
             TabControl1.Visible = False
