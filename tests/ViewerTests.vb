@@ -38,9 +38,13 @@ Public Class ViewerTests
         Return captions
     End Function
 
-    Private Shared Function Shown() As Form1
+    ''' <summary>Shows a new Form1 and opens in it a PDF of each name, which must show no message.</summary>
+    Private Shared Function Shown(ByVal ParamArray pdfNames As String()) As Form1
         Dim f As New Form1()
         f.Show()
+        For Each name As String In pdfNames
+            Assert.Empty(Open(f, WriteFile(name, "%PDF-1.4")))
+        Next
         Return f
     End Function
 
@@ -99,9 +103,7 @@ Public Class ViewerTests
 
     <Fact>
     Public Sub OpenAddsATabForEachFileAndKeepsTheTabOfABadOne()
-        Using f As Form1 = Shown()
-            Assert.Empty(Open(f, WriteFile("first.pdf", "%PDF-1.4")))
-            Assert.Empty(Open(f, WriteFile("second.pdf", "%PDF-1.4")))
+        Using f As Form1 = Shown("first.pdf", "second.pdf")
             Assert.Equal(2, f.TabControl1.TabCount)
             Assert.Equal(1, f.TabControl1.SelectedIndex)
             Assert.Equal("second.pdf", f.TabControl1.SelectedTab.Text)
@@ -120,9 +122,7 @@ Public Class ViewerTests
 
     <Fact>
     Public Sub TheTitleFollowsTheSelectedTab()
-        Using f As Form1 = Shown()
-            Open(f, WriteFile("first.pdf", "%PDF-1.4"))
-            Open(f, WriteFile("second.pdf", "%PDF-1.4"))
+        Using f As Form1 = Shown("first.pdf", "second.pdf")
             f.TabControl1.SelectedIndex = 0
             Assert.Equal("first.pdf - " + Plain, f.Text)
         End Using
@@ -130,9 +130,7 @@ Public Class ViewerTests
 
     <Fact>
     Public Sub CloseCurrentRemovesTheSelectedTabUntilNoneIsLeft()
-        Using f As Form1 = Shown()
-            Open(f, WriteFile("first.pdf", "%PDF-1.4"))
-            Open(f, WriteFile("second.pdf", "%PDF-1.4"))
+        Using f As Form1 = Shown("first.pdf", "second.pdf")
             f.TabControl1.SelectedIndex = 0
             f.CurrentPDFToolStripMenuItem.PerformClick()
             Assert.Equal("second.pdf", f.TabControl1.TabPages.Cast(Of TabPage)().Single().Text)
@@ -144,10 +142,7 @@ Public Class ViewerTests
 
     <Fact>
     Public Sub CloseAllRemovesEveryTabAndOpenStartsAgainAtOne()
-        Using f As Form1 = Shown()
-            For Each name As String In {"first.pdf", "second.pdf", "third.pdf"}
-                Open(f, WriteFile(name, "%PDF-1.4"))
-            Next
+        Using f As Form1 = Shown("first.pdf", "second.pdf", "third.pdf")
             f.AllPDFToolStripMenuItem.PerformClick()
             AssertNoFilesOpen(f)
             Open(f, WriteFile("first.pdf", "%PDF-1.4"))
