@@ -3,7 +3,7 @@ Public Class Form1
     ''' Counts open tabs. Tabs are only appended at the end, so this is also the index the next new
     ''' tab gets.
     ''' </summary>
-    Dim i As Integer = 0
+    Dim tabCount As Integer = 0
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim fd As OpenFileDialog = New OpenFileDialog()
@@ -14,9 +14,9 @@ Public Class Form1
             Dim wb As AxAcroPDFLib.AxAcroPDF
             wb = New AxAcroPDFLib.AxAcroPDF()
             TabControl1.TabPages.Add("1", "blank")
-            ' With two tabs open, i is 2 and the new tab sits at index 2, so this selects it
+            ' With two tabs open, tabCount is 2 and the new tab sits at index 2, so this selects it
             ' before the viewer is added.
-            TabControl1.SelectTab(i)
+            TabControl1.SelectTab(tabCount)
             wb.Name = "wb"
             wb.Dock = DockStyle.Fill
             TabControl1.SelectedTab.Controls.Add(wb)
@@ -27,12 +27,12 @@ Public Class Form1
             Catch
                 MsgBox("The file is either not a valide pdf file, corrupt or in use", MsgBoxStyle.Critical, "Error reading file")
             End Try
-            ' The tab is kept and titled even when loading fails, so i stays equal to the tab
+            ' The tab is kept and titled even when loading fails, so tabCount stays equal to the tab
             ' count.
             wb.Visible = True
-            TabControl1.TabPages(i).Text = System.IO.Path.GetFileNameWithoutExtension(strName) + ".pdf"
+            TabControl1.TabPages(tabCount).Text = System.IO.Path.GetFileNameWithoutExtension(strName) + ".pdf"
             Me.Text = TabControl1.SelectedTab.Text + " - " + "What-The PDF viewer"
-            i = i + 1
+            tabCount = tabCount + 1
             CurrentPDFToolStripMenuItem.Enabled = True
             AllPDFToolStripMenuItem.Enabled = True
         End If
@@ -48,7 +48,7 @@ Public Class Form1
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' A count of zero means no files are open, so the plain title is shown.
-        If i <= 0 Then
+        If tabCount <= 0 Then
             Me.Text = "What-The PDF viewer"
         Else
             Try
@@ -60,15 +60,15 @@ Public Class Form1
     End Sub
 
     Private Sub CurrentPDFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrentPDFToolStripMenuItem.Click
-        If i > 0 Then
-            ' Disposing the page removes it from TabControl1 along with its viewer. i must drop by
+        If tabCount > 0 Then
+            ' Disposing the page removes it from TabControl1 along with its viewer. tabCount must drop by
             ' one to keep matching the tab count.
             TabControl1.SelectedTab.Dispose()
-            i = i - 1
+            tabCount = tabCount - 1
             ' The selected index may not change when a page goes, so the title is set here too.
             TabControl1_SelectedIndexChanged(sender, e)
         End If
-        If i = 0 Then
+        If tabCount = 0 Then
             TabControl1.Visible = False
             AllPDFToolStripMenuItem.Enabled = False
             CurrentPDFToolStripMenuItem.Enabled = False
@@ -85,14 +85,14 @@ Public Class Form1
     End Sub
 
     Private Sub AllPDFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllPDFToolStripMenuItem.Click
-        If i > 0 Then
-            While Not i = 0
-                ' Each pass removes whichever tab became selected after the last removal, so i
+        If tabCount > 0 Then
+            While Not tabCount = 0
+                ' Each pass removes whichever tab became selected after the last removal, so tabCount
                 ' passes close every tab.
                 TabControl1.SelectedTab.Dispose()
-                i = i - 1
+                tabCount = tabCount - 1
             End While
-            i = 0
+            tabCount = 0
             TabControl1.Visible = False
             AllPDFToolStripMenuItem.Enabled = False
             CurrentPDFToolStripMenuItem.Enabled = False
