@@ -38,12 +38,17 @@ Public Class ViewerTests
         Return captions
     End Function
 
-    ''' <summary>Shows a new Form1 and opens in it a PDF of each name, which must show no message.</summary>
+    ''' <summary>Opens in f a PDF of the given name, which must show no message.</summary>
+    Private Shared Sub OpenPdf(ByVal f As Form1, ByVal name As String)
+        Assert.Empty(Open(f, WriteFile(name, "%PDF-1.4")))
+    End Sub
+
+    ''' <summary>Shows a new Form1 and opens in it a PDF of each name.</summary>
     Private Shared Function Shown(ByVal ParamArray pdfNames As String()) As Form1
         Dim f As New Form1()
         f.Show()
         For Each name As String In pdfNames
-            Assert.Empty(Open(f, WriteFile(name, "%PDF-1.4")))
+            OpenPdf(f, name)
         Next
         Return f
     End Function
@@ -145,7 +150,7 @@ Public Class ViewerTests
         Using f As Form1 = Shown("first.pdf", "second.pdf", "third.pdf")
             f.AllPDFToolStripMenuItem.PerformClick()
             AssertNoFilesOpen(f)
-            Open(f, WriteFile("first.pdf", "%PDF-1.4"))
+            OpenPdf(f, "first.pdf")
             Assert.Equal(1, f.TabControl1.TabCount)
             Assert.Equal("first.pdf - " + Plain, f.Text)
         End Using
